@@ -1,0 +1,35 @@
+Imports System.IO
+Imports System.Xml
+
+Public Class Blinds1
+
+    Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
+        Me.DialogResult = System.Windows.Forms.DialogResult.OK
+        ' Commits the cell still being edited, so its value reaches DataSet1 before saving.
+        Me.DataGridView1.EndEdit()
+        Me.DataSet1.AcceptChanges()
+
+        Dim q As String = My.Application.Info.DirectoryPath + "\Stuff\blinds.xml"
+        Dim fs As New FileStream(q, FileMode.Create)
+        Dim x As New XmlTextWriter(fs, System.Text.Encoding.Unicode)
+        ' Writing the schema with the data lets ReadXml on load restore the column types.
+        DataSet1.WriteXml(x, XmlWriteMode.WriteSchema)
+        x.Close()
+        My.Forms.Holdem.BlindUp()
+        Me.Close()
+    End Sub
+
+    Private Sub Cancel_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cancel_Button.Click
+        Me.DialogResult = System.Windows.Forms.DialogResult.Cancel
+        Me.Close()
+    End Sub
+
+    Private Sub Blinds1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Dim q As String = My.Application.Info.DirectoryPath + "\Stuff\blinds.xml"
+        DataSet1.ReadXml(q)
+        DataGridView1.DataSource = DataSet1
+        ' Must match the table name in blinds.xml.
+        DataGridView1.DataMember = "Blind"
+    End Sub
+
+End Class
