@@ -7,6 +7,8 @@ Public Class Blinds1
         Me.DialogResult = System.Windows.Forms.DialogResult.OK
         ' Commits the cell still being edited, so its value reaches DataSet1 before saving.
         Me.DataGridView1.EndEdit()
+        ' And the row, so that a level added with Add new is in its table.
+        Me.BindingSource1.EndEdit()
         Me.DataSet1.AcceptChanges()
 
         Dim q As String = My.Application.Info.DirectoryPath + "\Stuff\blinds.xml"
@@ -27,9 +29,9 @@ Public Class Blinds1
     Private Sub Blinds1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim q As String = My.Application.Info.DirectoryPath + "\Stuff\blinds.xml"
         DataSet1.ReadXml(q)
-        DataGridView1.DataSource = DataSet1
         ' Must match the table name in blinds.xml.
-        DataGridView1.DataMember = "Blind"
+        BindingSource1.DataMember = "Blind"
+        DataGridView1.DataSource = BindingSource1
     End Sub
 
 End Class
