@@ -15,7 +15,7 @@ Public Class Holdem
         Dim ds As New DataSet
         ds.ReadXml(My.Application.Info.DirectoryPath + "\Stuff\blinds.xml")
         Dim t As DataTable = ds.Tables("Blind")
-        If t Is Nothing OrElse t.Rows.Count = 0 Then
+        If t.Rows.Count = 0 Then
             BlindsLabel.Text = "Blinds: none"
         Else
             BlindsLabel.Text = "Blinds: " & t.Rows(0)("SmallBlind") & "/" & t.Rows(0)("BigBlind")

@@ -9,7 +9,7 @@ Public Class BlindsTests
     Private ReadOnly Main As Global.Holdem.Holdem = Global.Holdem.My.MyProject.Forms.Holdem
     Private ReadOnly BlindsFile As String = Path.Combine(Path.GetDirectoryName(GetType(Global.Holdem.Holdem).Assembly.Location), "Stuff", "blinds.xml")
 
-    ' Writes the levels a test starts from, with their schema as OK writes them.
+    ' Writes the levels a test starts from, with their schema as OK writes them, then opens the main window on them.
     Private Sub WriteLevels(ByVal ParamArray blinds As Integer())
         Dim ds As New DataSet("NewDataSet")
         Dim t As DataTable = ds.Tables.Add("Blind")
