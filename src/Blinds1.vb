@@ -7,8 +7,8 @@ Public Class Blinds1
         Me.DialogResult = System.Windows.Forms.DialogResult.OK
         ' Commits the cell still being edited, so its value reaches DataSet1 before saving.
         Me.DataGridView1.EndEdit()
-        ' And the row, so that a level added with Add new is in its table.
-        Me.BindingSource1.EndEdit()
+        ' And the row, so that a level added with Add new is in its table; the grid's empty new row is no level.
+        If Me.DataGridView1.CurrentCellAddress.Y <> Me.DataGridView1.NewRowIndex Then Me.BindingSource1.EndEdit()
         Me.DataSet1.AcceptChanges()
 
         Dim q As String = My.Application.Info.DirectoryPath + "\Stuff\blinds.xml"
