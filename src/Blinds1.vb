@@ -11,12 +11,12 @@ Public Class Blinds1
         If Me.DataGridView1.CurrentCellAddress.Y <> Me.DataGridView1.NewRowIndex Then Me.BindingSource1.EndEdit()
         Me.DataSet1.AcceptChanges()
 
-        Dim q As String = My.Application.Info.DirectoryPath + "\Stuff\blinds.xml"
-        Dim fs As New FileStream(q, FileMode.Create)
-        Dim x As New XmlTextWriter(fs, System.Text.Encoding.Unicode)
+        Dim fileName As String = My.Application.Info.DirectoryPath + "\Stuff\blinds.xml"
+        Dim fs As New FileStream(fileName, FileMode.Create)
+        Dim writer As New XmlTextWriter(fs, System.Text.Encoding.Unicode)
         ' Writing the schema with the data lets ReadXml on load restore the column types.
-        DataSet1.WriteXml(x, XmlWriteMode.WriteSchema)
-        x.Close()
+        DataSet1.WriteXml(writer, XmlWriteMode.WriteSchema)
+        writer.Close()
         My.Forms.Holdem.BlindUp()
         Me.Close()
     End Sub
@@ -27,8 +27,8 @@ Public Class Blinds1
     End Sub
 
     Private Sub Blinds1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim q As String = My.Application.Info.DirectoryPath + "\Stuff\blinds.xml"
-        DataSet1.ReadXml(q)
+        Dim fileName As String = My.Application.Info.DirectoryPath + "\Stuff\blinds.xml"
+        DataSet1.ReadXml(fileName)
         ' Must match the table name in blinds.xml.
         BindingSource1.DataMember = "Blind"
         DataGridView1.DataSource = BindingSource1
